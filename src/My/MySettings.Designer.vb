@@ -1,0 +1,90 @@
+Namespace My
+	
+	<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "8.0.0.0"),  _
+	 Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+	Partial Friend NotInheritable Class MySettings
+		Inherits Global.System.Configuration.ApplicationSettingsBase
+		
+		Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()),MySettings)
+		
+#Region "My.Settings Auto-Save Functionality"
+#If _MyType = "WindowsForms" Then
+    Private Shared addedHandler As Boolean
+
+    Private Shared addedHandlerLockObject As New Object
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
+        If My.Application.SaveMySettingsOnExit Then
+            My.Settings.Save()
+        End If
+    End Sub
+#End If
+#End Region
+		
+		Public Shared ReadOnly Property [Default]() As MySettings
+			Get
+				
+#If _MyType = "WindowsForms" Then
+               If Not addedHandler Then
+                    SyncLock addedHandlerLockObject
+                        If Not addedHandler Then
+                            AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                            addedHandler = True
+                        End If
+                    End SyncLock
+                End If
+#End If
+				Return defaultInstance
+			End Get
+		End Property
+		
+		<Global.System.Configuration.UserScopedSettingAttribute(),  _
+		 Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
+		Public Property MODO_AUTOMATICO() As Boolean
+			Get
+				Return CType(Me("MODO_AUTOMATICO"),Boolean)
+			End Get
+			Set
+				Me("MODO_AUTOMATICO") = value
+			End Set
+		End Property
+		
+		<Global.System.Configuration.UserScopedSettingAttribute(),  _
+		 Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+		Public Property COMPRESION() As Integer
+			Get
+				Return CType(Me("COMPRESION"),Integer)
+			End Get
+			Set
+				Me("COMPRESION") = value
+			End Set
+		End Property
+		
+		<Global.System.Configuration.UserScopedSettingAttribute(),  _
+		 Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+		Public Property MAX_REDUCCION() As Integer
+			Get
+				Return CType(Me("MAX_REDUCCION"),Integer)
+			End Get
+			Set
+				Me("MAX_REDUCCION") = value
+			End Set
+		End Property
+		
+		<Global.System.Configuration.UserScopedSettingAttribute(),  _
+		 Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+		Public Property RESULTS() As Integer
+			Get
+				Return CType(Me("RESULTS"),Integer)
+			End Get
+			Set
+				Me("RESULTS") = value
+			End Set
+		End Property
+	End Class
+End Namespace
