@@ -67,7 +67,7 @@ Public Class license
 	End Sub
 
 	Private Sub tcontrol_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcontrol.Tick
-		If Me.licencia.StatusText.StartsWith("http://") Then
+		If Me.licencia.StatusText?.StartsWith("http://") Then
 			LAST_URL = Me.licencia.StatusText
 		End If
 	End Sub
