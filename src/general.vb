@@ -201,15 +201,15 @@ Public Class general
     End Function
 
     ''' <summary>
-    ''' Splits on a comma, so only a comma decimal separator gives a fraction. With any other
-    ''' separator the string has no comma and is returned whole.
+    ''' The fraction is split off at the decimal separator, whether the culture writes a comma or
+    ''' a dot.
     ''' </summary>
     Public Shared Function getSizeStrfromVALOR(VALOR As Decimal, Optional TIPO As String = "MB") As String
         Dim result As String = ""
 
         Try
             Dim v As String = VALOR.ToString()
-            Dim sbv() As String = v.Split(",")
+            Dim sbv() As String = v.Replace(",", ".").Split(".")
 
 
             If sbv.Length = 1 Then

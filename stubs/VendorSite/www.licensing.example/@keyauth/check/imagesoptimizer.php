@@ -1,0 +1,1 @@
+Invalid purchase code.
