@@ -58,6 +58,10 @@ Public Class logo
             Dim m As New main
             Me.Hide()
             m.ShowDialog()
+            ' Under Mono, Application.Exit in main ends only this modal loop, and the program's own
+            ' loop then waits on the closed splash; without a main form that loop ends too.
+            My.Application.ApplicationContext.MainForm = Nothing
+            Me.salida()
         Catch ex As Exception
             MsgBox("There was an error loading the program components, the application will be closed now.", vbExclamation, "Warning")
             Me.salida()
