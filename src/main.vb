@@ -940,12 +940,13 @@ Public Class main
                     Dim direct_existente As String = ""
 
                     ' RESULTS = 1 writes into a subfolder beside each source. Any other value
-                    ' writes into the source's own folder.
+                    ' writes into the source's own folder. GetFullPath gives the path the form of the
+                    ' system, which the image encoder needs (under Mono it takes no backslashes).
                     If My.Settings.RESULTS = 1 Then
-                        d_RESULTS = Path.GetDirectoryName(direct_origen) & "\Galvaria Images Optimizer\"
+                        d_RESULTS = Path.GetFullPath(Path.GetDirectoryName(direct_origen) & "\Galvaria Images Optimizer\")
                         My.Computer.FileSystem.CreateDirectory(d_RESULTS)
                     Else
-                        d_RESULTS = Path.GetDirectoryName(direct_origen) & "\"
+                        d_RESULTS = Path.GetFullPath(Path.GetDirectoryName(direct_origen) & "\")
                     End If
 
 
@@ -1124,7 +1125,8 @@ Public Class main
     Public Function get_imagen_redimensionada(ByVal f_original As String, ByVal W As Integer, ByVal H As Integer) As String
 
         My.Computer.FileSystem.CreateDirectory(d_temp)
-        Dim d_salida As String = d_temp & Path.GetFileName(f_original)
+        ' In the form of the system, as the image encoder needs.
+        Dim d_salida As String = Path.GetFullPath(d_temp & Path.GetFileName(f_original))
 
         Try
             ' This delete must come before the resize. Otherwise a failed resize would leave an
