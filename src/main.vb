@@ -983,8 +983,8 @@ Public Class main
                             PB_.SizeMode = PictureBoxSizeMode.AutoSize
                             PB_.Load(direct_origen)
 
-                            Dim tamWKK As Integer = CInt(((NuevoTamanoActual * PB_.Width) / 100))
-                            Dim tamHKK As Integer = CInt(((NuevoTamanoActual * PB_.Height) / 100))
+                            Dim tamWKK As Integer = CInt(((NuevoTamanoActual * PB_.Image.Width) / 100))
+                            Dim tamHKK As Integer = CInt(((NuevoTamanoActual * PB_.Image.Height) / 100))
 
                             Dim FILE_SIZED As String = get_imagen_redimensionada(direct_origen, tamWKK, tamHKK)
                             If My.Computer.FileSystem.FileExists(FILE_SIZED) Then
