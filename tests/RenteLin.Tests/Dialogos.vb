@@ -107,7 +107,6 @@ Friend Module Dialogos
         File.WriteAllText(general.f_log_control, "")
         Dim m As New main()
         Esperar(Function() m.aviso_update.Text <> "Checking for updates..")
-        IO.File.AppendAllText("/tmp/upd.txt", m.aviso_update.Text & vbLf)
         Return m
     End Function
 

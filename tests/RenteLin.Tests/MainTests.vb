@@ -149,10 +149,9 @@ Public Class MainTests
                                             listadas = v.resultados.Items.Cast(Of String).ToArray()
                                             v.Close()
                                         End Sub)
-        Dim antes As Integer = Directory.GetFiles(general.d_logs).Length
         Pulsar(m.cbResults)
         Assert.Equal(2, listadas.Length)
-        Assert.True(Directory.GetFiles(general.d_logs).Length > antes OrElse antes > 0)
+        Assert.Contains(Directory.GetFiles(general.d_logs), Function(f) File.ReadAllText(f).Contains(Path.Combine(d, "otra")))
 
         Directory.Delete(Path.Combine(d, "Galvaria Images Optimizer"), True)
         Directory.Delete(Path.Combine(d, "otra", "Galvaria Images Optimizer"), True)
