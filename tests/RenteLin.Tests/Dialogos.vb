@@ -80,10 +80,33 @@ Friend Module Dialogos
     End Function
 
     ''' <summary>
-    ''' Clicks a control, a ColorButton included, as a mouse click would.
+    ''' Clicks a control, a ColorButton included, as a mouse click would ("OnDoubleClick" for a double click).
     ''' </summary>
-    Friend Sub Pulsar(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    Friend Sub Pulsar(ByVal c As Control, Optional ByVal evento As String = "OnClick")
+        GetType(Control).GetMethod(evento, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action with the program's web requests going to the vendor web stand-in (stubs/VendorSite)
+    ''' on a free port, serving that folder, or its own files where none is given. The stand-in is
+    ''' stopped after it, and requests then find no server.
+    ''' </summary>
+    Friend Sub ConSitio(ByVal accion As Action, Optional ByVal carpeta As String = Nothing)
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim puerto As Integer = DirectCast(libre.LocalEndpoint, Net.IPEndPoint).Port
+        libre.Stop()
+        Dim orden As String = """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "VendorSite.exe") & """ " & puerto & If(carpeta Is Nothing, "", " """ & carpeta & """")
+        Using sitio As Process = Process.Start(New ProcessStartInfo("mono", orden) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            sitio.StandardOutput.ReadLine()
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & puerto)
+            Try
+                accion()
+            Finally
+                sitio.Kill()
+                sitio.WaitForExit()
+            End Try
+        End Using
     End Sub
 
     ''' <summary>

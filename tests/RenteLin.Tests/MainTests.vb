@@ -187,6 +187,84 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub Doble_clic_en_una_fila_optimizada_compara_las_dos_imagenes()
+        Ajustes(False, 1, 5, 1)
+        Dim m As main = Ventana()
+        Listar(m, Imagenes(1))
+        Optimizar(m)
+        Dim mostradas As Size() = {}
+        Responder(Of visor)(Sub(v)
+                                mostradas = {v.original.Image.Size, v.optimizada.Image.Size}
+                                Pulsar(v.cb2)
+                            End Sub)
+        m.LISTA.CurrentCell = m.LISTA.Item(0, 0)
+        Pulsar(m.LISTA, "OnDoubleClick")
+        Assert.Equal({New Size(400, 300), New Size(200, 150)}, mostradas)
+
+        Dim copia As String = Path.Combine(d, "Galvaria Images Optimizer", "img1.jpg")
+        File.SetLastWriteTime(copia, #1/1/2020#)
+        m.overwrite.Checked = True
+        Optimizar(m)
+        Assert.True(File.GetLastWriteTime(copia) > #1/1/2020#)
+    End Sub
+
+    <Fact>
+    Public Sub Buscar_actualizaciones_compara_con_la_version_publicada()
+        Dim m As main = Ventana()
+        ConSitio(Sub() m.actualizar())
+        Assert.Equal("New version (1.2) available, clic here for more information..", m.aviso_update.Text)
+        Assert.Equal("on", m.aviso_update.Tag)
+
+        Dim publicada As String = Path.Combine(d, "www.vendor-site.example", "versions")
+        Directory.CreateDirectory(publicada)
+        File.WriteAllText(Path.Combine(publicada, "imagesoptimizer.html"), "1.1")
+        ConSitio(Sub() m.actualizar(), d)
+        Assert.Equal("You have the latest version", m.aviso_update.Text)
+        Assert.Equal("off", m.aviso_update.Tag)
+
+        m.actualizar()
+        Assert.Equal("Unable to contact with the server.", m.aviso_update.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Registro_de_cambios_no_vuelve_al_iniciar_y_se_abre_desde_ayuda()
+        Dim m As main = Ventana()
+        Dim mostrado As String = Nothing
+        Dim ver As Action(Of changelog) = Sub(c)
+                                              mostrado = c.indicador_version.Text
+                                              Pulsar(c.cbOk)
+                                          End Sub
+        Using Responder(ver)
+            m.paneles_inicio()
+        End Using
+        Assert.Null(mostrado)
+
+        Responder(ver)
+        m.ChangeLogToolStripMenuItem.PerformClick()
+        Assert.Equal("Online version", mostrado)
+    End Sub
+
+    <Fact>
+    Public Sub Acerca_de_y_licencia_aceptada_desde_ayuda()
+        Dim m As main = Ventana()
+        Dim creditos_abierto As Boolean = False
+        Responder(Of creditos)(Sub(c)
+                                   creditos_abierto = True
+                                   c.Close()
+                               End Sub)
+        m.AcercaDeToolStripMenuItem.PerformClick()
+        Assert.True(creditos_abierto)
+
+        Dim licencia As Object() = {}
+        Responder(Of license)(Sub(l)
+                                  licencia = {l.opc1.Checked, l.opc1.Enabled, l.opc2.Enabled, l.btnOk.Enabled}
+                                  l.btnOk.PerformClick()
+                              End Sub)
+        m.EndUserAgreementToolStripMenuItem.PerformClick()
+        Assert.Equal(New Object() {True, False, False, True}, licencia)
+    End Sub
+
+    <Fact>
     Public Sub Salir_pregunta_guarda_la_lista_y_borra_los_temporales()
         Dim m As main = Ventana()
         Dim img = Imagenes(1)

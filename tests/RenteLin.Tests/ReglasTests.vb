@@ -74,4 +74,37 @@ Public Class ReglasTests
         Assert.False(File.Exists(activacion.f_datos_licencia))
     End Sub
 
+    <Fact>
+    Public Sub La_activacion_pide_los_datos_y_el_servidor_rechaza_los_que_no_confirma()
+        File.Delete(activacion.f_datos_licencia)
+        activacion.setEstado("")
+        Dim p As New panel_activacion()
+        p.checkLicenciaOnline(True)
+        Assert.Equal("You must type your Envato's Username.", p.taviso.Text)
+        p.t_username.Text = "usuario"
+        p.checkLicenciaOnline(True)
+        Assert.Equal("You must type your application purchase code.", p.taviso.Text)
+
+        p.t_purchasecode.Text = "codigo-123"
+        Dim continuar As Boolean = True
+        ConSitio(Sub()
+                     p.checkLicenciaOnline(True)
+                     continuar = activacion.sePuedeContinuar()
+                 End Sub)
+        Assert.Equal("Username or purchase code are incorrect.", p.taviso.Text)
+        Assert.False(continuar)
+    End Sub
+
+    <Fact>
+    Public Sub Valorar_marca_el_voto_con_si_y_no_con_no()
+        File.Delete(general.f_rate_file)
+        Responder(Of rate)(Sub(r) Pulsar(r.cbNO))
+        general.panelVotacion()
+        Assert.False(File.Exists(general.f_rate_file))
+
+        Responder(Of rate)(Sub(r) Pulsar(r.cbSI))
+        general.panelVotacion()
+        Assert.True(File.Exists(general.f_rate_file))
+    End Sub
+
 End Class
