@@ -340,6 +340,12 @@ Public Class main
 
     Public Sub mensaje_update(ByVal mensaje As String, ByVal color_panel As Color, ByVal activo As Boolean)
         Try
+            ' Under Mono a banner changed and painted from the update thread is drawn garbled: once
+            ' the window is up, the change is made on its own thread.
+            If InvokeRequired Then
+                Invoke(New Action(Of String, Color, Boolean)(AddressOf mensaje_update), mensaje, color_panel, activo)
+                Exit Sub
+            End If
             pupdates.FillColor = color_panel
             pupdates.Refresh()
             aviso_update.Text = mensaje

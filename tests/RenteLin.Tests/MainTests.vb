@@ -9,7 +9,7 @@ Public Class MainTests
         Return Enumerable.Range(1, n).Select(Function(i) Jpeg(Path.Combine(d, "img" & i & ".jpg"))).ToArray()
     End Function
 
-    <Fact(Skip:="Mono's file dialog stalls now and then when a test types into it")>
+    <Fact>
     Public Sub Añadir_archivos_lista_los_jpeg_hasta_el_limite_de_la_demo()
         Dim m As main = Ventana()
         Dim img = Imagenes(6)
