@@ -98,12 +98,21 @@ Public Class ReglasTests
     <Fact>
     Public Sub Valorar_marca_el_voto_con_si_y_no_con_no()
         File.Delete(general.f_rate_file)
-        Responder(Of rate)(Sub(r) Pulsar(r.cbNO))
+        Dim ventana As rate = Nothing
+        Responder(Of rate)(Sub(r)
+                               ventana = r
+                               Pulsar(r.cbNO)
+                           End Sub)
         general.panelVotacion()
+        Assert.Equal(DialogResult.Cancel, ventana.DialogResult)
         Assert.False(File.Exists(general.f_rate_file))
 
-        Responder(Of rate)(Sub(r) Pulsar(r.cbSI))
+        Responder(Of rate)(Sub(r)
+                               ventana = r
+                               Pulsar(r.cbSI)
+                           End Sub)
         general.panelVotacion()
+        Assert.Equal(DialogResult.OK, ventana.DialogResult)
         Assert.True(File.Exists(general.f_rate_file))
     End Sub
 
