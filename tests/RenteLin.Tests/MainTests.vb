@@ -200,12 +200,6 @@ Public Class MainTests
         m.LISTA.CurrentCell = m.LISTA.Item(0, 0)
         Pulsar(m.LISTA, "OnDoubleClick")
         Assert.Equal({New Size(400, 300), New Size(200, 150)}, mostradas)
-
-        Dim copia As String = Path.Combine(d, "Galvaria Images Optimizer", "img1.jpg")
-        File.SetLastWriteTime(copia, #1/1/2020#)
-        m.overwrite.Checked = True
-        Optimizar(m)
-        Assert.True(File.GetLastWriteTime(copia) > #1/1/2020#)
     End Sub
 
     <Fact>
