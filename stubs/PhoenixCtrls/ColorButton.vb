@@ -60,6 +60,12 @@ Namespace PhoenixCtrls
         Public Property Toggled As Boolean
         Public Property UseCompatibleTextRendering As Boolean
 
+        ' The mouse capture is let go before Click, so clicks during a long Click handler reach other controls.
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            Capture = False
+            MyBase.OnClick(e)
+        End Sub
+
         Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
             MyBase.OnEnabledChanged(e)
             Invalidate()
