@@ -188,7 +188,7 @@ Public Class general
 
     Public Shared Function panelVotacion() As Boolean
         Dim panelvotar As New rate()
-        panelvotar.ShowDialog()
+        Return panelvotar.ShowDialog() = Windows.Forms.DialogResult.OK
     End Function
 
     Public Shared Function panelOpciones() As Boolean
@@ -218,11 +218,11 @@ Public Class general
             End If
 
             Try
-                ' Keeps three decimals, e.g. 12,3456 gives "12.345 MB"; with only two decimals
-                ' Substring(0, 3) throws and the catch keeps two, so 12,34 gives "12.34 MB".
+                ' Keeps three decimals, e.g. 12,3456 gives "12.345 MB"; with one or two decimals
+                ' Substring(0, 3) throws and the catch keeps them, so 12,34 gives "12.34 MB".
                 result = sbv(0) & "." & sbv(1).Substring(0, 3) & " " & TIPO
             Catch ex As Exception
-                result = sbv(0) & "." & sbv(1).Substring(0, 2) & " " & TIPO
+                result = sbv(0) & "." & sbv(1) & " " & TIPO
             End Try
         Catch ex As Exception
 

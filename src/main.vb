@@ -268,6 +268,9 @@ Public Class main
             ' A new Thread is built on every call, because a Thread object cannot be started
             ' twice.
             inicializar_threads()
+            ' The thread changes the window through Invoke, which needs the window's handle. At the
+            ' start the window is not shown yet, so the handle is made here.
+            If Not IsHandleCreated Then CreateHandle()
             thread_updater.Start()
         Catch ex As Exception
         End Try
@@ -284,9 +287,9 @@ Public Class main
                 Dim objhttp As WebRequest = WebRequest.Create(s_f_actualizacion)
                 Dim objhttpRESPONSE As WebResponse = objhttp.GetResponse()
                 Dim objREADER As New StreamReader(objhttpRESPONSE.GetResponseStream())
-                ' Response text that is not a number makes CDec throw, and the catch reports it as
-                ' a server failure.
-                Dim vActual As Decimal = CDec(objREADER.ReadToEnd())
+                ' The version is written with a dot, whatever the culture. Response text that is
+                ' not a number makes Parse throw, and the catch reports it as a server failure.
+                Dim vActual As Decimal = Decimal.Parse(objREADER.ReadToEnd(), Globalization.CultureInfo.InvariantCulture)
                 objREADER.Close()
 
 
@@ -340,8 +343,8 @@ Public Class main
 
     Public Sub mensaje_update(ByVal mensaje As String, ByVal color_panel As Color, ByVal activo As Boolean)
         Try
-            ' Under Mono a banner changed and painted from the update thread is drawn garbled: once
-            ' the window is up, the change is made on its own thread.
+            ' Under Mono a banner changed and painted from the update thread is drawn garbled: the
+            ' change is made on the window's own thread.
             If InvokeRequired Then
                 Invoke(New Action(Of String, Color, Boolean)(AddressOf mensaje_update), mensaje, color_panel, activo)
                 Exit Sub
@@ -975,77 +978,87 @@ Public Class main
                     End If
 
 
-                    ' MANAGMENT OF AUTOMATIC MODE
+                    Try
+                        ' MANAGMENT OF AUTOMATIC MODE
 
-                    If Not My.Settings.MODO_AUTOMATICO Then
+                        If Not My.Settings.MODO_AUTOMATICO Then
 
-                        If My.Settings.MAX_REDUCCION > 0 Then
+                            If My.Settings.MAX_REDUCCION > 0 Then
 
-                            ' MAX_REDUCCION is counted in tens of percent. For example, 3 gives
-                            ' 70, so a 4000x3000 image is drawn at 2800x2100.
-                            Dim NuevoTamanoActual As Integer = 100 - (My.Settings.MAX_REDUCCION * 10)
+                                ' MAX_REDUCCION is counted in tens of percent. For example, 3 gives
+                                ' 70, so a 4000x3000 image is drawn at 2800x2100.
+                                Dim NuevoTamanoActual As Integer = 100 - (My.Settings.MAX_REDUCCION * 10)
 
-                            Dim PB_ As New PictureBox
-                            PB_.SizeMode = PictureBoxSizeMode.AutoSize
-                            PB_.Load(direct_origen)
+                                Dim PB_ As New PictureBox
+                                PB_.SizeMode = PictureBoxSizeMode.AutoSize
+                                PB_.Load(direct_origen)
 
-                            Dim tamWKK As Integer = CInt(((NuevoTamanoActual * PB_.Image.Width) / 100))
-                            Dim tamHKK As Integer = CInt(((NuevoTamanoActual * PB_.Image.Height) / 100))
+                                Dim tamWKK As Integer = CInt(((NuevoTamanoActual * PB_.Image.Width) / 100))
+                                Dim tamHKK As Integer = CInt(((NuevoTamanoActual * PB_.Image.Height) / 100))
 
-                            Dim FILE_SIZED As String = get_imagen_redimensionada(direct_origen, tamWKK, tamHKK)
-                            If My.Computer.FileSystem.FileExists(FILE_SIZED) Then
-                                ' get_imagen_redimensionada returns its path even when resizing
-                                ' fails. The file only exists after a successful save, because the
-                                ' helper deletes any older copy first. Otherwise the original file
-                                ' is encoded.
-                                direct_origen = FILE_SIZED
+                                Dim FILE_SIZED As String = get_imagen_redimensionada(direct_origen, tamWKK, tamHKK)
+                                If My.Computer.FileSystem.FileExists(FILE_SIZED) Then
+                                    ' get_imagen_redimensionada returns its path even when resizing
+                                    ' fails. The file only exists after a successful save, because the
+                                    ' helper deletes any older copy first. Otherwise the original file
+                                    ' is encoded.
+                                    direct_origen = FILE_SIZED
+                                End If
+
+                                PB_.Dispose()
+
                             End If
 
-                            PB_.Dispose()
-
                         End If
 
-                    End If
 
+                        ' loading image
+                        ' Read through memory, so the file is not kept open and can be its own target.
+                        Dim img As Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(direct_origen)))
 
-                    ' loading image
-                    Dim img As Image = Image.FromFile(direct_origen)
-
-                    ' Automatic mode replaces the quality for every file, whatever
-                    ' optimizar_privado was given. Above 2097152 bytes (2 MiB) the quality is 10,
-                    ' above 1 MiB it is 20, above 512 KiB it is 30, and otherwise 40. For example,
-                    ' 1572864 bytes gives 20.
-                    If My.Settings.MODO_AUTOMATICO Then
-                        Dim finfo As New FileInfo(direct_origen)
-                        If finfo.Length > 2097152 Then
-                            calidad = 10
-                        ElseIf finfo.Length > 1048576 Then
-                            calidad = 20
-                        ElseIf finfo.Length > 524288 Then
-                            calidad = 30
-                        Else
-                            calidad = 40
+                        ' Automatic mode replaces the quality for every file, whatever
+                        ' optimizar_privado was given. Above 2097152 bytes (2 MiB) the quality is 10,
+                        ' above 1 MiB it is 20, above 512 KiB it is 30, and otherwise 40. For example,
+                        ' 1572864 bytes gives 20.
+                        If My.Settings.MODO_AUTOMATICO Then
+                            Dim finfo As New FileInfo(direct_origen)
+                            If finfo.Length > 2097152 Then
+                                calidad = 10
+                            ElseIf finfo.Length > 1048576 Then
+                                calidad = 20
+                            ElseIf finfo.Length > 524288 Then
+                                calidad = 30
+                            Else
+                                calidad = 40
+                            End If
+                            ' Slot 0 of myEncoderParameters is replaced so the next Save uses this
+                            ' file's quality.
+                            myEncoderParameter = New EncoderParameter(System.Drawing.Imaging.Encoder.Quality, calidad)
+                            myEncoderParameters.Param(0) = myEncoderParameter
                         End If
-                        ' Slot 0 of myEncoderParameters is replaced so the next Save uses this
-                        ' file's quality.
-                        myEncoderParameter = New EncoderParameter(System.Drawing.Imaging.Encoder.Quality, calidad)
-                        myEncoderParameters.Param(0) = myEncoderParameter
-                    End If
 
 
-                    ' When overwriting is off and the target exists, nothing is written. That
-                    ' existing file's size is still read below and counted in the totals.
-                    If overwrite.Checked Then
-                        img.Save(direct_existente, jgpegEncoder, myEncoderParameters)
-                    Else
-                        If Not My.Computer.FileSystem.FileExists(direct_existente) Then
+                        ' When overwriting is off and the target exists, nothing is written. That
+                        ' existing file's size is still read below and counted in the totals.
+                        If overwrite.Checked Then
                             img.Save(direct_existente, jgpegEncoder, myEncoderParameters)
+                        Else
+                            If Not My.Computer.FileSystem.FileExists(direct_existente) Then
+                                img.Save(direct_existente, jgpegEncoder, myEncoderParameters)
+                            End If
                         End If
-                    End If
 
-                    LISTA.Item(cpaths2.Index, n).Value = direct_existente
+                        LISTA.Item(cpaths2.Index, n).Value = direct_existente
 
-                    img.Dispose()
+                        img.Dispose()
+                    Catch ex As Exception
+                        ' A file that cannot be read or written is marked, and the run goes on with
+                        ' the next one.
+                        LISTA.Item(cestado.Index, n).Style.ForeColor = Color.Red
+                        LISTA.Item(cestado.Index, n).Value = "Error"
+                        n += 1
+                        Continue While
+                    End Try
 
                     Dim f_o As New FileInfo(direct_origen)
                     Dim f_d As New FileInfo(direct_existente)

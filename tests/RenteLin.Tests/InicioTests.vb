@@ -12,12 +12,14 @@ Public Class InicioTests
                                   l.opc1.Checked = True
                                   l.btnOk.PerformClick()
                               End Sub)
-        Responder(Of changelog)(Sub(c) Pulsar(c.cbOk))
         Dim titulo As String = ""
-        Responder(Of main)(Sub(m)
-                               titulo = m.Text
-                               m.salir()
-                           End Sub)
+        Responder(Of changelog)(Sub(c)
+                                    Pulsar(c.cbOk)
+                                    Responder(Of main)(Sub(m)
+                                                           titulo = m.Text
+                                                           m.salir()
+                                                       End Sub)
+                                End Sub)
         Global.RenteLin.My.MyProject.Application.Run(New String() {})
 
         Assert.False(aceptar_activo)

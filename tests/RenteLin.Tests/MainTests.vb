@@ -96,14 +96,17 @@ Public Class MainTests
         Assert.Equal("You must select at least one image before continue.", m.taviso.Text)
 
         Dim img = Imagenes(2)
-        Listar(m, img)
+        Dim roto As String = Path.Combine(d, "roto.jpg")
+        File.WriteAllText(roto, "not an image")
+        Listar(m, roto, img(0), img(1))
         File.Delete(img(1))
         Dim previa As String = Path.Combine(d, "[Galvaria] img1.jpg")
         File.WriteAllText(previa, "previous result")
         m.overwrite.Checked = False
-        Optimizar(m)
+        Assert.NotNull(Optimizar(m))
 
-        Assert.Equal(1, m.LISTA.RowCount)
+        Assert.Equal(2, m.LISTA.RowCount)
+        Assert.Equal("Error", m.LISTA.Item(m.cestado.Index, 0).Value)
         Assert.Equal("previous result", File.ReadAllText(previa))
 
         m.overwrite.Checked = True
@@ -205,7 +208,10 @@ Public Class MainTests
     <Fact>
     Public Sub Buscar_actualizaciones_compara_con_la_version_publicada()
         Dim m As main = Ventana()
+        Dim antes = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("es-ES")
         ConSitio(Sub() m.actualizar())
+        Threading.Thread.CurrentThread.CurrentCulture = antes
         Assert.Equal("New version (1.2) available, clic here for more information..", m.aviso_update.Text)
         Assert.Equal("on", m.aviso_update.Tag)
 
@@ -216,8 +222,11 @@ Public Class MainTests
         Assert.Equal("You have the latest version", m.aviso_update.Text)
         Assert.Equal("off", m.aviso_update.Tag)
 
-        m.actualizar()
-        Assert.Equal("Unable to contact with the server.", m.aviso_update.Text)
+        Dim hilos As New List(Of Integer)
+        AddHandler m.aviso_update.TextChanged, Sub() hilos.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        m.actualizarAsyn()
+        Assert.True(Esperar(Function() m.aviso_update.Text = "Unable to contact with the server."))
+        Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, hilos.Distinct())
     End Sub
 
     <Fact>

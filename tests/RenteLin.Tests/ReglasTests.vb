@@ -11,6 +11,7 @@ Public Class ReglasTests
                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(cultura)
                 Assert.Equal("12.345 MB", general.getSizeStrfromVALOR(12.3456D, "MB"))
                 Assert.Equal("12.34 MB", general.getSizeStrfromVALOR(12.34D, "MB"))
+                Assert.Equal("12.3 MB", general.getSizeStrfromVALOR(12.3D, "MB"))
                 Assert.Equal("12 %", general.getSizeStrfromVALOR(12D, "%"))
             Next
         Finally
