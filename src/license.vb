@@ -35,26 +35,26 @@ Public Class license
 	' Creación del formulario
 	'--------------------------------
 
-	Private Sub licencia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub license_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		Me.tcontrol.Enabled = True
 	End Sub
 	'--------------------------------
 	' Eventos del formulario
 	'--------------------------------
 
-	Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opc2.CheckedChanged
+	Private Sub opc2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opc2.CheckedChanged
 		If opc2.Checked = True Then
 			btnOk.Enabled = False
 		Else
 			btnOk.Enabled = True
 		End If
 	End Sub
-	Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+	Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
 		Me.tcontrol.Enabled = False
 		Me.DialogResult = Windows.Forms.DialogResult.OK
 	End Sub
 
-	Private Sub btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+	Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
 		Me.tcontrol.Enabled = False
 		Me.DialogResult = Windows.Forms.DialogResult.Cancel
 	End Sub

@@ -398,15 +398,15 @@ Public Class main
         Try
             ' ROWSELECTED starts at -1 until a row is entered. Reading that row throws, and the
             ' exception is swallowed.
-            Dim k1 As String = LISTA.Item(cpaths.Index, ROWSELECTED).Value
-            Dim k2 As String = LISTA.Item(cpaths2.Index, ROWSELECTED).Value
+            Dim f_original As String = LISTA.Item(cpaths.Index, ROWSELECTED).Value
+            Dim f_optimizada As String = LISTA.Item(cpaths2.Index, ROWSELECTED).Value
             ' The side-by-side viewer needs both the original and the optimized file. Otherwise
             ' the original opens in its default program.
-            If My.Computer.FileSystem.FileExists(k1) And My.Computer.FileSystem.FileExists(k2) Then
-                Dim v As New visor(k1, k2)
+            If My.Computer.FileSystem.FileExists(f_original) And My.Computer.FileSystem.FileExists(f_optimizada) Then
+                Dim v As New visor(f_original, f_optimizada)
                 v.ShowDialog()
             Else
-                Process.Start(k1)
+                Process.Start(f_original)
             End If
         Catch ex As Exception
 
@@ -875,7 +875,7 @@ Public Class main
             Try
 
                 barra.Value = 0
-                Dim jgpegEncoder As ImageCodecInfo = Nothing
+                Dim jpegEncoder As ImageCodecInfo = Nothing
                 Dim myEncoderParameter As New EncoderParameter(System.Drawing.Imaging.Encoder.Quality, calidad)
                 Dim myEncoders As ImageCodecInfo() = ImageCodecInfo.GetImageEncoders()
                 Dim myEncoderParameters As New EncoderParameters(1)
@@ -883,7 +883,7 @@ Public Class main
                 ' Get a ImageCodecInfo object that represents the JPEG codec.
                 For j As Integer = 0 To myEncoders.Length - 1
                     If myEncoders(j).MimeType = "image/jpeg" Then
-                        jgpegEncoder = myEncoders(j)
+                        jpegEncoder = myEncoders(j)
                         Exit For
                     End If
                 Next j
@@ -993,10 +993,10 @@ Public Class main
                                 PB_.SizeMode = PictureBoxSizeMode.AutoSize
                                 PB_.Load(direct_origen)
 
-                                Dim tamWKK As Integer = CInt(((NuevoTamanoActual * PB_.Image.Width) / 100))
-                                Dim tamHKK As Integer = CInt(((NuevoTamanoActual * PB_.Image.Height) / 100))
+                                Dim anchoNuevo As Integer = CInt(((NuevoTamanoActual * PB_.Image.Width) / 100))
+                                Dim altoNuevo As Integer = CInt(((NuevoTamanoActual * PB_.Image.Height) / 100))
 
-                                Dim FILE_SIZED As String = get_imagen_redimensionada(direct_origen, tamWKK, tamHKK)
+                                Dim FILE_SIZED As String = get_imagen_redimensionada(direct_origen, anchoNuevo, altoNuevo)
                                 If My.Computer.FileSystem.FileExists(FILE_SIZED) Then
                                     ' get_imagen_redimensionada returns its path even when resizing
                                     ' fails. The file only exists after a successful save, because the
@@ -1041,10 +1041,10 @@ Public Class main
                         ' When overwriting is off and the target exists, nothing is written. That
                         ' existing file's size is still read below and counted in the totals.
                         If overwrite.Checked Then
-                            img.Save(direct_existente, jgpegEncoder, myEncoderParameters)
+                            img.Save(direct_existente, jpegEncoder, myEncoderParameters)
                         Else
                             If Not My.Computer.FileSystem.FileExists(direct_existente) Then
-                                img.Save(direct_existente, jgpegEncoder, myEncoderParameters)
+                                img.Save(direct_existente, jpegEncoder, myEncoderParameters)
                             End If
                         End If
 

@@ -7,9 +7,9 @@ Public Class rate
 
     Private Sub cbSI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbSI.Click
 
-        Dim MyDir As String = "http://codecanyon.net/downloads"
+        Dim url As String = "http://codecanyon.net/downloads"
         Try
-            Process.Start(MyDir)
+            Process.Start(url)
         Catch ex As Exception
 
         End Try
@@ -20,9 +20,9 @@ Public Class rate
         If My.Computer.Network.IsAvailable = True Then
             Try
                 ' False overwrites the file, so it holds only the latest rating time.
-                Dim sr As New IO.StreamWriter(general.f_rate_file, False, System.Text.Encoding.Default)
-                sr.WriteLine(Date.Now())
-                sr.Close() '* Cerramos El Archivo *
+                Dim sw As New IO.StreamWriter(general.f_rate_file, False, System.Text.Encoding.Default)
+                sw.WriteLine(Date.Now())
+                sw.Close() '* Cerramos El Archivo *
             Catch ex As Exception
 
             End Try
@@ -41,9 +41,9 @@ Public Class rate
 
     Public Sub showHelp()
         '   .. Mostramos la ayuda
-        Dim MyDir As String = "http://vendor-site.example/envato/@ratesoftware/"
+        Dim url As String = "http://vendor-site.example/envato/@ratesoftware/"
         Try
-            Process.Start(MyDir)
+            Process.Start(url)
         Catch ex As Exception
 
         End Try

@@ -12,10 +12,10 @@ Public Class resumen_operacion
         ' The percentage is cut at the first space and then the first dot, so "37.5 %" gives 37.
         ' Text that is not a whole number goes to the Catch and leaves LED2 at its designer
         ' colour.
-        Dim entero As String() = porcentaje.Split(" "c)
+        Dim partes As String() = porcentaje.Split(" "c)
         Try
-            Dim entero_negativo As String() = entero(0).Split("."c)
-            Dim numero As Integer = CType(entero_negativo(0), Integer)
+            Dim partes_numero As String() = partes(0).Split("."c)
+            Dim numero As Integer = CType(partes_numero(0), Integer)
             ' Bands are 50 and up, 15 to 49, 1 to 14, then zero or below.
             If numero >= 50 Then
                 LED2.FillColor = Color.LimeGreen
