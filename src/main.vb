@@ -125,8 +125,7 @@ Public Class main
     End Sub
 
     Public Sub opciones_seleccion()
-        Dim pcurr As New Point(Cursor.Position.X, Cursor.Position.Y)
-        CM.Show(pcurr, ToolStripDropDownDirection.Default)
+        CM.Show(Cursor.Position, ToolStripDropDownDirection.Default)
     End Sub
 
     Private Sub cbClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbClear.Click
@@ -299,8 +298,8 @@ Public Class main
                 ' Decimal.ToString can use a comma as the decimal separator, depending on culture.
                 ' Replacing it first means "1,5" and "1.5" both split into {"1","5"}. A whole
                 ' number gives one part and lands in the "Unable to check" branch.
-                Dim vc() As String = vActual.ToString.Replace(",", ".").Split(CChar("."))
-                Dim va() As String = version_actual_s.Split(CChar("."))
+                Dim vc() As String = vActual.ToString.Replace(",", ".").Split("."c)
+                Dim va() As String = version_actual_s.Split("."c)
 
                 If (vc.Length = 2 And va.Length = 2) Then
 
@@ -496,8 +495,7 @@ Public Class main
                             LISTA.Item(cestado.Index, LISTA.RowCount - 1).Style.BackColor = Color.White
                             LISTA.Item(cestado.Index, LISTA.RowCount - 1).Style.ForeColor = Color.RoyalBlue
 
-                            Dim finfo As New FileInfo(FILE)
-                            TOTAL_SIZE_ORIGINAL += finfo.Length
+                            TOTAL_SIZE_ORIGINAL += f.Length
 
                         End If
                     End If
@@ -583,8 +581,7 @@ Public Class main
                             LISTA.Item(cestado.Index, LISTA.RowCount - 1).Style.BackColor = Color.White
                             LISTA.Item(cestado.Index, LISTA.RowCount - 1).Style.ForeColor = Color.RoyalBlue
 
-                            Dim finfo As New FileInfo(FILE)
-                            TOTAL_SIZE_ORIGINAL += finfo.Length
+                            TOTAL_SIZE_ORIGINAL += f.Length
 
                         End If
                     End If
@@ -661,7 +658,7 @@ Public Class main
 
             sr.Close()
 
-            For Each fp As String In archivos_temp
+            For Each FILE As String In archivos_temp
 
                 ' Unlike adding files by hand, loading the saved list truncates it to MAX_DEMO
                 ' silently.
@@ -670,8 +667,6 @@ Public Class main
                         Exit For
                     End If
                 End If
-
-                Dim FILE As String = fp
 
                 If Not ARCHIVO_AÑADIDOS.Contains(FILE) Then
                     ARCHIVO_AÑADIDOS.Add(FILE)
@@ -1060,10 +1055,7 @@ Public Class main
                         Continue While
                     End Try
 
-                    Dim f_o As New FileInfo(direct_origen)
                     Dim f_d As New FileInfo(direct_existente)
-                    Dim v_o = CDec(f_o.Length)
-                    Dim v_d = CDec(f_d.Length)
                     TOTAL_SIZE_OPTIMIZED += f_d.Length
 
                     LISTA.Item(csize2.Index, n).Value = getSizeFromFile(direct_existente)
