@@ -99,21 +99,12 @@ Public Class ReglasTests
     <Fact>
     Public Sub Valorar_marca_el_voto_con_si_y_no_con_no()
         File.Delete(general.f_rate_file)
-        Dim ventana As rate = Nothing
-        Responder(Of rate)(Sub(r)
-                               ventana = r
-                               Pulsar(r.cbNO)
-                           End Sub)
-        general.panelVotacion()
-        Assert.Equal(DialogResult.Cancel, ventana.DialogResult)
+        Responder(Of rate)(Sub(r) Pulsar(r.cbNO))
+        Assert.False(general.panelVotacion())
         Assert.False(File.Exists(general.f_rate_file))
 
-        Responder(Of rate)(Sub(r)
-                               ventana = r
-                               Pulsar(r.cbSI)
-                           End Sub)
-        general.panelVotacion()
-        Assert.Equal(DialogResult.OK, ventana.DialogResult)
+        Responder(Of rate)(Sub(r) Pulsar(r.cbSI))
+        Assert.True(general.panelVotacion())
         Assert.True(File.Exists(general.f_rate_file))
     End Sub
 
